@@ -42,7 +42,7 @@ Public Class Ferienmodder
         Dim directory As String
         For Each directory In My.Computer.FileSystem.GetDirectories(My.Settings.omsipath & "\maps", FileIO.SearchOption.SearchTopLevelOnly, "*")
             If My.Computer.FileSystem.DirectoryExists(directory & "\TTData") Then
-                Dim btn As ToolStripMenuItem = KarteLadenToolStripMenuItem.DropDownItems.Add(directory.Replace(My.Settings.omsipath & "\maps\", ""))
+                Dim btn As ToolStripMenuItem = KarteLadenToolStripMenuItem.DropDownItems.Add(IO.Path.GetFileName(directory))
                 btn.Tag = directory
                 btnArray.Add(btn)
                 AddHandler btn.Click, AddressOf btnArray_Click
@@ -156,6 +156,10 @@ Public Class Ferienmodder
         changepage = True
         TripChecker.Show()
         Me.Close()
+    End Sub
+
+    Private Sub ÜberDasProgrammToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ÜberDasProgrammToolStripMenuItem1.Click
+        AboutBox1.Show()
     End Sub
 
     Private Sub MapToolsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles MapToolsToolStripMenuItem1.Click
@@ -358,7 +362,7 @@ Public Class Ferienmodder
                 all &= vbNewLine & vbNewLine & werte
             End If
         Next
-        My.Computer.FileSystem.WriteAllText(path & "\Holidays.txt", all, False)
+        My.Computer.FileSystem.WriteAllText(path & "\Holidays.txt", all, False, System.Text.Encoding.GetEncoding(1250))
     End Sub
 
     ''' <summary>

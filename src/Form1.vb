@@ -93,7 +93,7 @@ Public Class Form1
 
         For Each savedPath In pathsToBusses
             For Each file In filesToSync
-                My.Computer.FileSystem.CopyFile(file, savedPath & file.Replace(Application.StartupPath & "\Data", ""), True)
+                My.Computer.FileSystem.CopyFile(file, savedPath & IO.Path.GetFileName(file), True)
                 bgw_status.ReportProgress(pb_status.Value + 1, "Synchronisiere Dateien: " & IO.Path.GetFileName(file))
             Next
         Next

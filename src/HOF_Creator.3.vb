@@ -30,6 +30,10 @@ Partial Public Class HOF_Creator
         Me.Close()
     End Sub
 
+    Private Sub ÜberDasProgrammToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ÜberDasProgrammToolStripMenuItem1.Click
+        AboutBox1.Show()
+    End Sub
+
     Private Sub HOF_Creator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         hof = New Hof
         ' Remembers this tool as the last one opened.
@@ -40,16 +44,14 @@ Partial Public Class HOF_Creator
             C2PinChangerToolStripMenuItem1.Visible = True
         End If
         For Each foldername In My.Computer.FileSystem.GetDirectories(My.Settings.omsipath & "\Vehicles\Announcements\")
-            ' The first Replace removes the prefix for an omsipath that ends in a backslash, the
-            ' second for one that does not. With omsipath "C:\Omsi",
-            ' "C:\Omsi\Vehicles\Announcements\Foo" becomes "Foo".
-            txt_announcementfolder.Items.Add(foldername.Replace(My.Settings.omsipath & "Vehicles\Announcements\", "").Replace(My.Settings.omsipath & "\Vehicles\Announcements\", ""))
+            ' Only the folder's own name is listed: "C:\Omsi\Vehicles\Announcements\Foo" becomes "Foo".
+            txt_announcementfolder.Items.Add(IO.Path.GetFileName(foldername))
         Next
         For Each foldername In My.Computer.FileSystem.GetDirectories(My.Settings.omsipath & "\Vehicles\Anzeigen\Rollband_SD79\")
-            txt_rollbandordner.Items.Add(foldername.Replace(My.Settings.omsipath & "Vehicles\Anzeigen\Rollband_SD79\", "").Replace(My.Settings.omsipath & "\Vehicles\Anzeigen\Rollband_SD79\", ""))
+            txt_rollbandordner.Items.Add(IO.Path.GetFileName(foldername))
         Next
         For Each foldername In My.Computer.FileSystem.GetDirectories(My.Settings.omsipath & "\Vehicles\Anzeigen\Seitenschilder\")
-            txt_seitenschildordner.Items.Add(foldername.Replace(My.Settings.omsipath & "Vehicles\Anzeigen\Seitenschilder\", "").Replace(My.Settings.omsipath & "\Vehicles\Anzeigen\Seitenschilder\", ""))
+            txt_seitenschildordner.Items.Add(IO.Path.GetFileName(foldername))
         Next
 
         ' The downloaded text is discarded and any failure is swallowed, so loading works without
@@ -249,6 +251,7 @@ Partial Public Class HOF_Creator
         Catch
         End Try
         txt_term_name.Text = term.intern
+        CheckBox1.Checked = term.allex
         txt_term_ibis1.Text = term.ibis1
         txt_term_ibis2.Text = term.ibis2
         txt_term_einfach.Text = term.einfach

@@ -46,7 +46,7 @@ Public Class MapTools
         ' the Tag holds the full path.
         For Each directory As String In My.Computer.FileSystem.GetDirectories(My.Settings.omsipath & "\maps", FileIO.SearchOption.SearchTopLevelOnly, "*")
             If My.Computer.FileSystem.DirectoryExists(directory & "\TTData") = True Then
-                Dim btn_open As ToolStripMenuItem = KarteLadenToolStripMenuItem.DropDownItems.Add(directory.Replace(My.Settings.omsipath & "\maps\", ""))
+                Dim btn_open As ToolStripMenuItem = KarteLadenToolStripMenuItem.DropDownItems.Add(IO.Path.GetFileName(directory))
                 btn_open.Tag = directory : btnArray.Add(btn_open) : AddHandler btn_open.Click, AddressOf btnArray_Click
             End If
         Next
@@ -420,7 +420,7 @@ Public Class MapTools
                     If obj_name = toreplacepath Then
                         ' Only the path line two below the header is overwritten; the header and
                         ' the other lines of the section stay.
-                        objectlist(linecount + 2) = replacepath.Replace(My.Settings.omsipath & "\", "").Replace(My.Settings.omsipath, "")
+                        objectlist(linecount + 2) = replacepath.Replace(My.Settings.omsipath & IO.Path.DirectorySeparatorChar, "").Replace(My.Settings.omsipath, "")
                     End If
                 End If
                 linecount += 1
@@ -456,7 +456,7 @@ Public Class MapTools
                 .Title = "Bitte das neue Objekt auswählen."
                 .Multiselect = False
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                    replacepath = .FileName.ToString.Replace(My.Settings.omsipath, "")
+                    replacepath = .FileName.ToString
                     ' The selected item is the full object path, so it compares directly with the
                     ' tile line. The button is off in folder mode, where items are folders.
                     toreplacepath = lb_objects.SelectedItem

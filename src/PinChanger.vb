@@ -19,7 +19,7 @@ Public Class PinChanger
         txt_fahrernummer.Text = data(2).Trim()
         txt_pin.Text = data(6).Trim()
         txt_dienstnummer.Text = data(10).Trim()
-        Me.BackgroundImage = System.Drawing.Image.FromFile(My.Settings.omsipath & "\Vehicles\HH109_Stadtgelenkbus2012_HHA\Texture\almex_zettel.bmp")
+        Me.BackgroundImage = System.Drawing.Image.FromStream(New IO.MemoryStream(My.Computer.FileSystem.ReadAllBytes(My.Settings.omsipath & "\Vehicles\HH109_Stadtgelenkbus2012_HHA\Texture\almex_zettel.bmp")))
         Dim analyticsclient As New System.Net.WebClient
         Try
             analyticsclient.DownloadString(My.Resources.Analytics_URL & "c2pinchanger")

@@ -25,13 +25,11 @@ Public Class Startup
         If My.Application.CommandLineArgs.Count > 0 Then
 
             ' Es muss sich um eine Hof-Datei handeln 
-            Dim command As String = System.Environment.CommandLine
-            Dim v As Array = Split(command, """ ", -1)
-            Dim datei As String = v(1).ToString.Replace("""", "")
+            Dim datei As String = My.Application.CommandLineArgs(0)
             Dim newhof As New HOF_Creator
+            newhof.Show()
             newhof.hof = New Hof(My.Computer.FileSystem.ReadAllText(datei, Encoding.GetEncoding(1250)).Split(CChar(vbCrLf)))
             newhof.refresh_data()
-            newhof.Show()
 
             ' Analytics Tracking 
             Try

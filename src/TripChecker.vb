@@ -42,7 +42,7 @@ Public Class TripChecker
             If My.Computer.FileSystem.DirectoryExists(folder & "\TTData") Then
                 ' The menu shows the folder name relative to the maps folder, and Tag keeps the
                 ' full path for loading.
-                Dim btn As ToolStripMenuItem = Me.KarteLadenToolStripMenuItem.DropDownItems.Add(folder.Replace(My.Settings.omsipath & "\maps\", ""))
+                Dim btn As ToolStripMenuItem = Me.KarteLadenToolStripMenuItem.DropDownItems.Add(IO.Path.GetFileName(folder))
                 btn.Tag = folder
                 btnArray.Add(btn)
                 AddHandler btn.Click, AddressOf btnArray_Click
@@ -236,6 +236,10 @@ Public Class TripChecker
         changepage = True
         HOF_Creator.Show()
         Me.Close()
+    End Sub
+
+    Private Sub ÜberDasProgrammToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ÜberDasProgrammToolStripMenuItem1.Click
+        AboutBox1.Show()
     End Sub
 
     Private Sub FerienmodderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FerienmodderToolStripMenuItem.Click

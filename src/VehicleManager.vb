@@ -135,6 +135,11 @@ Public Class VehicleManager
         Close()
     End Sub
 
+    Private Sub DatenNeuEinlesenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DatenNeuEinlesenToolStripMenuItem.Click
+        vehicles.Clear()
+        Call load_data()
+    End Sub
+
     Private Sub MenuStrip1_ItemClicked(sender As System.Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MenuStrip1.ItemClicked
 
     End Sub

@@ -1,0 +1,43 @@
+Imports System.IO
+Imports System.Windows.Forms
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' A fresh copy of stubs/omsi for each test, set as the program's OMSI folder.
+''' </summary>
+Friend Module Omsi
+    Public ReadOnly Property Settings As ELROREX.OMSI.Tools.My.MySettings
+        Get
+            Return ELROREX.OMSI.Tools.My.MySettings.Default
+        End Get
+    End Property
+
+    Public Function Fresh() As String
+        Dim stubs As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(stubs, "stubs", "omsi"))
+            stubs = Path.GetDirectoryName(stubs.TrimEnd("/"c))
+        Loop
+        Dim target As String = Path.Combine(Path.GetTempPath(), "omsi_" & Guid.NewGuid().ToString("N"))
+        My.Computer.FileSystem.CopyDirectory(Path.Combine(stubs, "stubs", "omsi"), target)
+        Settings.omsipath = target
+        Return target
+    End Function
+
+    ''' <summary>
+    ''' Runs the message loop until the condition holds, for background workers and their reports.
+    ''' </summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(20)
+        Do Until condition()
+            If Now > until Then Throw New TimeoutException()
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Application.DoEvents()
+    End Sub
+
+    Public Function ReadText(ByVal file As String) As String
+        Return My.Computer.FileSystem.ReadAllText(file, Text.Encoding.GetEncoding(1250))
+    End Function
+End Module
