@@ -30,6 +30,6 @@ Public Class StartTests
         Assert.Equal("trip", Omsi.Settings.last_open)
         Assert.False(checker.TripCheckerToolStripMenuItem.Enabled)
         Assert.True(checker.C2PinChangerToolStripMenuItem1.Available)
-        checker.Hide()
+        checker.Dispose()
     End Sub
 End Class
