@@ -106,7 +106,7 @@ Public Class Form1
         ' Data is emptied permanently, bypassing the recycle bin, so the next run starts from
         ' fresh copies.
         For Each file In filesToSync
-            My.Computer.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(file)
             bgw_status.ReportProgress(pb_status.Value + 1, "Lösche Sicherungsdaten: " & IO.Path.GetFileName(file))
         Next
 

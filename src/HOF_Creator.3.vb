@@ -106,22 +106,22 @@ Partial Public Class HOF_Creator
             txt_rollbandordner.Text = hof.globalstr(1)
             txt_seitenschildordner.Text = hof.globalstr(2)
             txt_9xx.Text = hof.globalstr(3)
-            ' Picks the last pick-list entry that starts with the stored value, so the box shows
-            ' the full entry, not just the stored prefix.
+            ' Picks the pick-list entry whose number equals the stored value, which is kept without
+            ' its leading zero, so the box shows the full entry, not just the stored number.
             For Each it As String In txt_9xx.Items
-                If it.StartsWith(hof.globalstr(3)) Then
+                If Val(it) = Val(hof.globalstr(3)) Then
                     txt_9xx.Text = it
                 End If
             Next
             txt_8xx.Text = hof.globalstr(4)
             For Each it As String In txt_8xx.Items
-                If it.StartsWith(hof.globalstr(4)) Then
+                If Val(it) = Val(hof.globalstr(4)) Then
                     txt_8xx.Text = it
                 End If
             Next
             txt_5xx.Text = hof.globalstr(5)
             For Each it As String In txt_5xx.Items
-                If it.StartsWith(hof.globalstr(5)) Then
+                If Val(it) = Val(hof.globalstr(5)) Then
                     txt_5xx.Text = it
                 End If
             Next

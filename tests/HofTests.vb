@@ -60,6 +60,9 @@ Public Class HofTests
         Assert.Equal(2, form.lb_trips.Items.Count)
         Assert.Equal("Musterstadt", form.txt_name.Text)
         Assert.Equal("Musterstadt", form.txt_announcementfolder.Text)
+        Assert.Equal("01-""E"" an erster Stelle", form.txt_9xx.Text)
+        Assert.Equal("04-""N"" an erster Stelle", form.txt_8xx.Text)
+        Assert.Equal({"1", "4", "5"}, form.hof.globalstr.Skip(3))
         form.TabControl1.SelectedTab = form.TabPage2
         form.lv_busstops.Items(3).Selected = True
         Assert.Equal("Schule", form.txt_stop_name.Text)

@@ -17,7 +17,8 @@ Friend Module Omsi
         Do Until Directory.Exists(Path.Combine(stubs, "stubs", "omsi"))
             stubs = Path.GetDirectoryName(stubs.TrimEnd("/"c))
         Loop
-        Dim target As String = Path.Combine(Path.GetTempPath(), "omsi_" & Guid.NewGuid().ToString("N"))
+        Dim target As String = Path.Combine(Path.GetTempPath(), "omsi_tests")
+        If Directory.Exists(target) Then Directory.Delete(target, True)
         My.Computer.FileSystem.CopyDirectory(Path.Combine(stubs, "stubs", "omsi"), target)
         Settings.omsipath = target
         Return target
