@@ -12,7 +12,7 @@ Public Class Busstop
 
     Private hoffile As Hof
 
-    Public Sub fillData()
+    Private Sub fillData()
         Do While v_data.Count < 10
             v_data.Add("")
         Loop
