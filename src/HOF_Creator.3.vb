@@ -221,6 +221,8 @@ Partial Public Class HOF_Creator
     Private Sub cmd_term_add_Click(sender As Object, e As EventArgs) Handles cmd_term_add.Click
         hof.terminii.Add(New Terminus(hof))
         refresh_terminii()
+        ' Under Mono, Find with an empty name in refresh_terminii selects an item while onit is set.
+        lv_terminii.SelectedItems.Clear()
         For Each item As ListViewItem In lv_terminii.Items
             ' Relies on a new Terminus showing id -1. Only the first such item is selected.
             If item.Text = "-1" Then

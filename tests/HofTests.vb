@@ -63,13 +63,16 @@ Public Class HofTests
         Assert.Equal("01-""E"" an erster Stelle", form.txt_9xx.Text)
         Assert.Equal("04-""N"" an erster Stelle", form.txt_8xx.Text)
         Assert.Equal({"1", "4", "5"}, form.hof.globalstr.Skip(3))
+        form.cmd_term_add.PerformClick()
+        form.CheckBox1.Checked = True
+        Assert.True(form.hof.getTerminusByCode(-1).allex)
         form.TabControl1.SelectedTab = form.TabPage2
         form.lv_busstops.Items(3).Selected = True
         Assert.Equal("Schule", form.txt_stop_name.Text)
         Assert.Equal("Schulstraße", form.txt_stop_innen2.Text)
         form.TabControl1.SelectedTab = form.TabPage1
         form.lv_terminii.SelectedItems.Clear()
-        form.lv_terminii.Items(1).Selected = True
+        form.lv_terminii.Items(2).Selected = True
         Assert.Equal("Rathaus", form.txt_term_name.Text)
         Assert.True(form.CheckBox1.Checked)
         form.TabControl1.SelectedTab = form.TabPage3
