@@ -13,14 +13,6 @@ Public Class Changelog
         }
         Dim seit As Integer = 0
         If Not Integer.TryParse(version, seit) OrElse seit < 0 OrElse seit > notes.Length Then seit = 0
-        Dim temp As String = ""
-        For i As Integer = seit To notes.Length - 1
-            If temp = "" Then
-                temp = notes(i)
-            Else
-                temp &= vbNewLine & notes(i)
-            End If
-        Next
-        Return temp
+        Return String.Join(vbNewLine, notes.Skip(seit))
     End Function
 End Class
