@@ -143,6 +143,8 @@ Public Class Hof
 
         For Each t As Terminus In terminii
             str &= vbCrLf & t.ToString
+            ' Padded again once written, so later edits still find every slot.
+            t.fillData()
         Next
         str &= vbCrLf & "[end]"
         str &= vbCrLf & vbCrLf & "####################" & vbCrLf & "BUS STOPS" & vbCrLf & "####################"

@@ -36,6 +36,8 @@ Partial Public Class HOF_Creator
 
     Private Sub HOF_Creator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         hof = New Hof
+        ' Mono lays the name box in the menu bar out 0 wide unless its text box has a minimum width.
+        txt_name.TextBox.MinimumSize = New Size(200, 0)
         ' Remembers this tool as the last one opened.
         My.Settings.last_open = "hof"
         My.Settings.Save()
@@ -261,6 +263,7 @@ Partial Public Class HOF_Creator
         txt_term_doppU.Text = term.doppeltUnten
         txt_term_rollb.Text = term.rollband
         txt_term_krüger.Text = term.krüger
+        txt_term_steckschild.Text = term.steckschild
         txt_term_annax_front.Text = term.ANNAX_Front
         txt_term_annax_heck.Text = term.ANNAX_Heck
         txt_term_busfanat_oben.Text = term.Busfanat_Oben

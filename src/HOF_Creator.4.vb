@@ -124,8 +124,8 @@ Partial Public Class HOF_Creator
         last_busstop.innenanzeige2 = txt_stop_innen2.Text
         last_busstop.wien_ansagenlänge = txt_stopp_anslänge.Text
         last_busstop.wien_IBIS = txt_stop_ibis_wien.Text
-        ' Line breaks are stored as "@", for example "A" CRLF "B" becomes "A@B".
-        last_busstop.wien_innenanzeige = txt_stop_innenanzeige_wien.Text.Replace(vbCrLf, "@")
+        ' Line breaks (CRLF, or LF under Mono) are stored as "@", for example "A" CRLF "B" becomes "A@B".
+        last_busstop.wien_innenanzeige = txt_stop_innenanzeige_wien.Text.Replace(vbCrLf, "@").Replace(vbLf, "@")
         last_busstop.wabencode = txt_stop_wabe.Text
         last_busstop.wien_hstCode = txt_stop_wien_hst.Text
         refresh_stops()

@@ -420,7 +420,7 @@ Public Class MapTools
                     If obj_name = toreplacepath Then
                         ' Only the path line two below the header is overwritten; the header and
                         ' the other lines of the section stay.
-                        objectlist(linecount + 2) = replacepath.Replace(My.Settings.omsipath & IO.Path.DirectorySeparatorChar, "").Replace(My.Settings.omsipath, "")
+                        objectlist(linecount + 2) = replacepath.Replace(My.Settings.omsipath & IO.Path.DirectorySeparatorChar, "").Replace(My.Settings.omsipath, "").Replace("/", "\")
                     End If
                 End If
                 linecount += 1

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 
 Public Class HofTests
     Private Function LoadHof(ByVal file As String) As Hof
@@ -17,6 +18,8 @@ Public Class HofTests
         Assert.Equal("Schulstraße", hof.getBusstopByInterName("Schule").innenanzeige2)
         hof.busstops.Add(New Busstop(hof))
         hof.save(file & ".neu")
+        hof.getTerminusByCode(3).krüger = "Bahnhof"
+        hof.save(file & ".neu")
         Dim again As Hof = LoadHof(file & ".neu")
         Assert.Equal(hof.globalstr, again.globalstr)
         Assert.Equal(hof.servicetrip, again.servicetrip)
@@ -24,6 +27,7 @@ Public Class HofTests
         Assert.Equal(hof.busstops.Select(Function(b) b.ToString.TrimEnd(vbTab)), again.busstops.Select(Function(b) b.ToString.TrimEnd(vbTab)))
         Assert.Equal(hof.trips.Select(Function(t) t.ToString), again.trips.Select(Function(t) t.ToString))
         Assert.Equal("Rathaus", again.getTripByLineCirc("1001").terminus.intern)
+        Assert.Equal("Bahnhof", again.getTerminusByCode(3).krüger)
     End Sub
 
     <Fact>
@@ -51,6 +55,7 @@ Public Class HofTests
         Dim omsipath As String = Omsi.Fresh()
         Dim form As New HOF_Creator
         form.Show()
+        Assert.Equal(200, form.txt_name.Width)
         Assert.Contains("Musterstadt", form.txt_announcementfolder.Items.Cast(Of String))
         Assert.Contains("Musterstadt", form.txt_rollbandordner.Items.Cast(Of String))
         form.hof = LoadHof(Path.Combine(omsipath, "Vehicles", "MAN_SD202", "Musterstadt.hof"))
@@ -70,10 +75,14 @@ Public Class HofTests
         form.lv_busstops.Items(3).Selected = True
         Assert.Equal("Schule", form.txt_stop_name.Text)
         Assert.Equal("Schulstraße", form.txt_stop_innen2.Text)
+        form.txt_stop_innenanzeige_wien.Text = "Markt" & vbLf & "Platz"
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.txt_stop_innenanzeige_wien, {EventArgs.Empty})
+        Assert.Equal("Markt@Platz", form.hof.getBusstopByInterName("Schule").wien_innenanzeige)
         form.TabControl1.SelectedTab = form.TabPage1
         form.lv_terminii.SelectedItems.Clear()
         form.lv_terminii.Items(2).Selected = True
         Assert.Equal("Rathaus", form.txt_term_name.Text)
+        Assert.Equal("rh_steck", form.txt_term_steckschild.Text)
         Assert.True(form.CheckBox1.Checked)
         form.TabControl1.SelectedTab = form.TabPage3
         form.lb_trips.SelectedIndex = 1

@@ -43,7 +43,7 @@ Public Class MapTests
         Assert.Equal(before.Length, after.Length)
         For i As Integer = 0 To before.Length - 1
             If before(i).Trim = "Sceneryobjects\Trees\oak.sco" Then
-                Assert.Equal(Path.Combine("Sceneryobjects", "Trees", "birch.sco"), after(i).Trim)
+                Assert.Equal("Sceneryobjects\Trees\birch.sco", after(i).Trim)
             Else
                 Assert.Equal(before(i).Trim, after(i).Trim)
             End If
