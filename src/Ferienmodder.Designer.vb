@@ -170,6 +170,7 @@ Partial Class Ferienmodder
         'HinzufügenToolStripMenuItem
         '
         Me.HinzufügenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AlleToolStripMenuItem, Me.ToolStripSeparator3, Me.OsternToolStripMenuItem, Me.ChristiHimmelfahrtToolStripMenuItem, Me.PfingstenToolStripMenuItem, Me.FronleichnamToolStripMenuItem, Me.MariäHimmelfahrtToolStripMenuItem, Me.ToolStripSeparator2, Me.NeujahrToolStripMenuItem, Me.HeiligeDreiKönigeToolStripMenuItem, Me.TagDerArbeitToolStripMenuItem, Me.TagDerDeutschenEinheitToolStripMenuItem, Me.ReformationstagToolStripMenuItem, Me.AllerheiligenToolStripMenuItem, Me.WeihnachtenToolStripMenuItem})
+        Me.HinzufügenToolStripMenuItem.Enabled = False
         Me.HinzufügenToolStripMenuItem.Name = "HinzufügenToolStripMenuItem"
         Me.HinzufügenToolStripMenuItem.Size = New System.Drawing.Size(81, 20)
         Me.HinzufügenToolStripMenuItem.Text = "Hinzufügen"

@@ -88,12 +88,15 @@ Public Class Ferienmodder
         ferien.Sort()
 
         fillData()
+        ' Holidays are added only to a loaded map.
+        HinzufügenToolStripMenuItem.Enabled = True
 
     End Sub
 
     ''' <summary>
     ''' Rebuilds the year list from both collections, adding each year once. lb_year is Sorted, so
-    ''' the order of insertion does not matter.
+    ''' the order of insertion does not matter. A year is always selected afterwards: the one chosen
+    ''' before, else the first, and a map without entries gets the current year.
     ''' </summary>
     Sub fillData()
         lb_year.Items.Clear()
@@ -126,7 +129,10 @@ Public Class Ferienmodder
             End If
         Next
 
-        lb_year.SelectedItem = selectedyear
+        If lb_year.Items.Count = 0 Then lb_year.Items.Add(Now.Year)
+        ' The items are year numbers, selectedyear is their text.
+        If selectedyear <> "" Then lb_year.SelectedItem = CInt(selectedyear)
+        If lb_year.SelectedIndex = -1 Then lb_year.SelectedIndex = 0
     End Sub
 
 #Region "MENU"
@@ -228,6 +234,7 @@ Public Class Ferienmodder
     ''' that name loads it into the edit fields.
     ''' </summary>
     Private Sub cmd_ferien_add_Click(sender As Object, e As EventArgs) Handles cmd_ferien_add.Click
+        If ferien Is Nothing Then Exit Sub
         ferien.Add(New Ferien("NEU", New Date(selectedyear, 1, 1), New Date(selectedyear, 1, 1)))
         lb_year_SelectedIndexChanged()
 
@@ -243,11 +250,13 @@ Public Class Ferienmodder
     End Sub
 
     ''' <summary>
-    ''' After a Yes, removes the entry last loaded into the edit fields.
+    ''' After a Yes, removes the entry last loaded into the edit fields and rebuilds the list.
     ''' </summary>
     Private Sub cmd_ferien_remove_Click(sender As Object, e As EventArgs) Handles cmd_ferien_remove.Click
+        If last_ferien Is Nothing Then Exit Sub
         If MsgBox("Möchten sie " & last_ferien.name & " von " & last_ferien.begin.Year & " löschen?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ferien.Remove(last_ferien)
+            lb_year_SelectedIndexChanged()
             Try
                 lv_ferien.Items(0).Selected = True
             Catch ex As Exception
@@ -260,20 +269,22 @@ Public Class Ferienmodder
     End Sub
 
     ''' <summary>
-    ''' Edits go straight into last_ferien and the selected row. A row must be selected, because
-    ''' SelectedItems(0) is read without a check.
+    ''' Edits go straight into last_ferien and the selected row, and only while a row is selected.
     ''' </summary>
     Private Sub txt_ferien_name_TextChanged(sender As Object, e As EventArgs) Handles txt_ferien_name.TextChanged
+        If lv_ferien.SelectedItems.Count = 0 Then Exit Sub
         last_ferien.name = txt_ferien_name.Text
         lv_ferien.SelectedItems(0).Text = txt_ferien_name.Text
     End Sub
 
     Private Sub dtp_ferien_start_ValueChanged(sender As Object, e As EventArgs) Handles dtp_ferien_start.ValueChanged
+        If lv_ferien.SelectedItems.Count = 0 Then Exit Sub
         last_ferien.begin = dtp_ferien_start.Value
         lv_ferien.SelectedItems(0).SubItems(1).Text = dtp_ferien_start.Value.Day & "." & dtp_ferien_start.Value.Month & "." & dtp_ferien_start.Value.Year
     End Sub
 
     Private Sub dtp_ferien_ende_ValueChanged(sender As Object, e As EventArgs) Handles dtp_ferien_ende.ValueChanged
+        If lv_ferien.SelectedItems.Count = 0 Then Exit Sub
         last_ferien.ende = dtp_ferien_ende.Value
         lv_ferien.SelectedItems(0).SubItems(2).Text = dtp_ferien_ende.Value.Day & "." & dtp_ferien_ende.Value.Month & "." & dtp_ferien_ende.Value.Year
     End Sub
@@ -295,6 +306,7 @@ Public Class Ferienmodder
     End Sub
 
     Private Sub cmd_feiertag_add_Click(sender As Object, e As EventArgs) Handles cmd_feiertag_add.Click
+        If feiertage Is Nothing Then Exit Sub
         feiertage.Add(New Feiertag("NEU", New Date(selectedyear, 1, 1)))
         lb_year_SelectedIndexChanged()
 
@@ -310,8 +322,10 @@ Public Class Ferienmodder
     End Sub
 
     Private Sub cmd_feiertag_rem_Click(sender As Object, e As EventArgs) Handles cmd_feiertag_rem.Click
+        If last_feiertag Is Nothing Then Exit Sub
         If MsgBox("Möchten sie " & last_feiertag.name & " von " & last_feiertag.datum.Year & " löschen?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             feiertage.Remove(last_feiertag)
+            lb_year_SelectedIndexChanged()
             Try
                 lv_feiertage.Items(0).Selected = True
             Catch ex As Exception
@@ -323,11 +337,13 @@ Public Class Ferienmodder
     End Sub
 
     Private Sub txt_ferientag_name_TextChanged(sender As Object, e As EventArgs) Handles txt_ferientag_name.TextChanged
+        If lv_feiertage.SelectedItems.Count = 0 Then Exit Sub
         last_feiertag.name = txt_ferientag_name.Text
         lv_feiertage.SelectedItems(0).Text = txt_ferientag_name.Text
     End Sub
 
     Private Sub dtp_feiertage_date_ValueChanged(sender As Object, e As EventArgs) Handles dtp_feiertage_date.ValueChanged
+        If lv_feiertage.SelectedItems.Count = 0 Then Exit Sub
         last_feiertag.datum = dtp_feiertage_date.Value
         lv_feiertage.SelectedItems(0).SubItems(1).Text = dtp_feiertage_date.Value.Day & "." & dtp_feiertage_date.Value.Month & "." & dtp_feiertage_date.Value.Year
     End Sub
@@ -337,6 +353,8 @@ Public Class Ferienmodder
     ''' replaces Holidays.txt. Dates are written as yyyymmdd, so 7 March 2024 becomes 20240307.
     ''' </summary>
     Private Sub SpeichernToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SpeichernToolStripMenuItem.Click
+        ' Without a loaded map there is nothing to save and no file to write.
+        If ferien Is Nothing Then Exit Sub
         Dim all As String = ""
         For Each ferie In ferien
             Dim werte As String = "[holidays]" & vbNewLine _
@@ -379,9 +397,16 @@ Public Class Ferienmodder
 #Region "Hinzufuegen"
 
     ''' <summary>
+    ''' Shows the added holidays: the lists are rebuilt once the clicked item has added them.
+    ''' </summary>
+    Private Sub HinzufügenToolStripMenuItem_DropDownItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles HinzufügenToolStripMenuItem.DropDownItemClicked, AlleToolStripMenuItem.DropDownItemClicked
+        BeginInvoke(New MethodInvoker(AddressOf lb_year_SelectedIndexChanged))
+    End Sub
+
+    ''' <summary>
     ''' Entries are appended as they stand. Nothing checks for one already in the list, so repeating
-    ''' a menu item gives duplicates. A year must have been selected, since selectedyear is
-    ''' converted to the year number.
+    ''' a menu item gives duplicates. The menu is enabled once a map is loaded, and a year is then
+    ''' always selected, since selectedyear is converted to the year number.
     ''' </summary>
     Private Sub NeujahrToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NeujahrToolStripMenuItem.Click
         feiertage.Add(New Feiertag("Neujahr " & selectedyear, New Date(selectedyear, 1, 1)))

@@ -54,7 +54,7 @@ Public Class Form1
                 HOF_Verwaltung.CheckedListBox1.Items.Add(IO.Path.GetFileNameWithoutExtension(file))
             End If
 
-            bgw_status.ReportProgress(pb_status.Value + 1, "Kopiere .hof-Dateien: " & IO.Path.GetFileName(file))
+            bgw_status.ReportProgress(allFiles.IndexOf(file) + 1, "Kopiere .hof-Dateien: " & IO.Path.GetFileName(file))
         Next
 
         ' Blocks until the dialog closes; its choices are read only afterwards.
@@ -94,7 +94,7 @@ Public Class Form1
         For Each savedPath In pathsToBusses
             For Each file In filesToSync
                 My.Computer.FileSystem.CopyFile(file, savedPath & IO.Path.GetFileName(file), True)
-                bgw_status.ReportProgress(pb_status.Value + 1, "Synchronisiere Dateien: " & IO.Path.GetFileName(file))
+                bgw_status.ReportProgress(pathsToBusses.IndexOf(savedPath) * filesToSync.Count + filesToSync.IndexOf(file) + 1, "Synchronisiere Dateien: " & IO.Path.GetFileName(file))
             Next
         Next
 
@@ -107,14 +107,28 @@ Public Class Form1
         ' fresh copies.
         For Each file In filesToSync
             My.Computer.FileSystem.DeleteFile(file)
-            bgw_status.ReportProgress(pb_status.Value + 1, "Lösche Sicherungsdaten: " & IO.Path.GetFileName(file))
+            bgw_status.ReportProgress(filesToSync.IndexOf(file) + 1, "Lösche Sicherungsdaten: " & IO.Path.GetFileName(file))
         Next
 
 
         MsgBox("Abgeschlossen!")
 
-        Me.Close()
+    End Sub
 
+    ''' <summary>
+    ''' Closes the form on the UI thread. A failed run shows its error and empties Data, as a
+    ''' finished run does, so the next run lists every file again.
+    ''' </summary>
+    Private Sub bgw_status_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw_status.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("Der Abgleich wurde abgebrochen: " & e.Error.Message)
+            If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\Data\") Then
+                For Each file In My.Computer.FileSystem.GetFiles(Application.StartupPath & "\Data\")
+                    My.Computer.FileSystem.DeleteFile(file)
+                Next
+            End If
+        End If
+        Me.Close()
     End Sub
 
     Private Sub bgw_status_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles bgw_status.ProgressChanged

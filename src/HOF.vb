@@ -69,15 +69,14 @@ Public Class Hof
         Next
         For i As Integer = 0 To hofdata.Length - 1
             If hofdata(i).StartsWith("[global_strings]") Then
-                ' The count line is followed by that many strings. The body runs before the test,
-                ' so one line is read even when the count is 0.
+                ' The count line is followed by that many strings; a count of 0 reads none.
                 Dim count As Integer = CInt(hofdata(i + 1))
                 i += 1
-                Do
+                Do While count > 0
                     i += 1
                     globalstr.Add(hofdata(i))
                     count -= 1
-                Loop While count > 0
+                Loop
             ElseIf hofdata(i).StartsWith("[name]") Then
                 name = hofdata(i + 1).TrimEnd()
             ElseIf hofdata(i).StartsWith("[servicetrip]") Then

@@ -148,7 +148,8 @@ Partial Public Class HOF_Creator
         ' Sorts in place, so the order in hof changes too, not just the display.
         hof.terminii.Sort()
         For Each term In hof.terminii
-            Dim lvi = lv_terminii.Items.Add(CStr(term.id))
+            ' The id is also the item's key, so the selection can be found again below.
+            Dim lvi = lv_terminii.Items.Add(CStr(term.id), CStr(term.id), "")
             If term.allex Then
                 lvi.SubItems.Add("X")
             Else
@@ -165,7 +166,7 @@ Partial Public Class HOF_Creator
         Next
         lv_terminii.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
         Try
-            Dim moo As ListViewItem = lv_terminii.Items.Find(txt_term_name.Text, True)(0)
+            Dim moo As ListViewItem = lv_terminii.Items.Find(prev_sel, False)(0)
             moo.Selected = True
             moo.EnsureVisible()
         Catch
@@ -187,7 +188,7 @@ Partial Public Class HOF_Creator
         cmb_stop.Items.Clear()
         hof.busstops.Sort()
         For Each stop_ As Busstop In hof.busstops
-            Dim lvi = lv_busstops.Items.Add(stop_.internname)
+            Dim lvi = lv_busstops.Items.Add(stop_.internname, stop_.internname, "")
             ' data(0) is skipped because the first column already holds internname.
             For i = 1 To stop_.data.Count - 1
                 lvi.SubItems.Add(stop_.data(i))
@@ -223,7 +224,7 @@ Partial Public Class HOF_Creator
     Private Sub cmd_term_add_Click(sender As Object, e As EventArgs) Handles cmd_term_add.Click
         hof.terminii.Add(New Terminus(hof))
         refresh_terminii()
-        ' Under Mono, Find with an empty name in refresh_terminii selects an item while onit is set.
+        ' refresh_terminii selects the previous terminus again while onit is set.
         lv_terminii.SelectedItems.Clear()
         For Each item As ListViewItem In lv_terminii.Items
             ' Relies on a new Terminus showing id -1. Only the first such item is selected.
@@ -382,13 +383,12 @@ Partial Public Class HOF_Creator
 
     ''' <summary>
     ''' Despite its name, this handles TextChanged. It runs on every keystroke but acts only when
-    ''' the text exactly matches an existing stop.
+    ''' the text exactly matches an existing stop and a stop of the trip is selected.
     ''' </summary>
     Private Sub cmb_stop_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_stop.TextChanged
-        If cmb_stop.Items.Contains(cmb_stop.Text) Then
-            ' IndexOf returns the first equal string, so with duplicate stop names the first
-            ' occurrence is the one replaced.
-            lb_stops.Items(lb_stops.Items.IndexOf(lb_stops.SelectedItem)) = cmb_stop.Text
+        If cmb_stop.Items.Contains(cmb_stop.Text) And lb_stops.SelectedIndex <> -1 Then
+            ' The selected row is replaced, also when the trip holds the same stop twice.
+            lb_stops.Items(lb_stops.SelectedIndex) = cmb_stop.Text
             ' The listbox order is the source of truth. The trip's stop list is rebuilt from it in
             ' full after each change.
             last_trip.stops.Clear()

@@ -54,6 +54,11 @@ Partial Public Class HOF_Creator
                             Next
                         End If
                     Next
+                    ' A file whose stops are all unknown, or that has no station blocks, gives no trip.
+                    If stops.Count = 0 Then
+                        MsgBox("In " & IO.Path.GetFileName(ttp) & " wurden keine Haltestellen gefunden, die Datei wird übersprungen.")
+                        Continue For
+                    End If
                     ' A terminus named after the owner is created when none exists, so that
                     ' getTerminusByName further down finds one.
                     If hof.getTerminusByName(owner) Is Nothing Then
@@ -143,7 +148,7 @@ Partial Public Class HOF_Creator
 
     Private Sub txt_term_ibis1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_term_ibis1.LostFocus, txt_term_ibis2.LostFocus, txt_term_ibis2.Enter, txt_term_ibis1.Enter, nud_term_id.LostFocus, nud_term_id.Enter, txt_term_name.Enter, txt_term_name.LostFocus, txt_term_steckschild.LostFocus, txt_term_steckschild.Enter, txt_term_annax_front.LostFocus, txt_term_annax_front.Enter, txt_term_annax_heck.LostFocus, txt_term_annax_heck.Enter,
         txt_term_uel_unten.LostFocus, txt_term_uel_unten.Enter, txt_term_uel_oben.LostFocus, txt_term_uel_oben.Enter, txt_term_gegenroute.LostFocus, txt_term_gegenroute.Enter, txt_term_busfanat_unten.LostFocus, txt_term_busfanat_unten.Enter, txt_term_busfanat_oben.LostFocus, txt_term_busfanat_oben.Enter, txt_term_wien_ibis.LostFocus, txt_term_wien_ibis.Enter,
-        txt_term_lawo_front_oben.LostFocus, txt_term_lawo_front_oben.Enter, txt_term_lawo_front_unten.LostFocus, txt_term_lawo_front_unten.Enter, txt_term_lawo_seite_unten.Enter, txt_term_lawo_seite_oben.LostFocus, txt_term_nl_innen2.LostFocus, txt_term_nl_innen2.Enter, txt_term_nl_innen1.LostFocus, txt_term_nl_innen1.Enter, txt_term_rollb.Enter, txt_term_rollb.LostFocus, txt_term_krüger.Enter,
+        txt_term_lawo_front_oben.LostFocus, txt_term_lawo_front_oben.Enter, txt_term_lawo_front_unten.LostFocus, txt_term_lawo_front_unten.Enter, txt_term_lawo_seite_unten.Enter, txt_term_lawo_seite_unten.LostFocus, txt_term_lawo_seite_oben.LostFocus, txt_term_nl_innen2.LostFocus, txt_term_nl_innen2.Enter, txt_term_nl_innen1.LostFocus, txt_term_nl_innen1.Enter, txt_term_rollb.Enter, txt_term_rollb.LostFocus, txt_term_krüger.Enter,
         txt_term_krüger.LostFocus, txt_term_einfach.Enter, txt_term_einfach.LostFocus, txt_term_doppU.Enter, txt_term_doppU.LostFocus, txt_term_doppO.Enter, txt_term_doppO.LostFocus
         If onit Then Exit Sub
         ' An exception in any assignment skips the remaining fields without a message, but
@@ -319,16 +324,19 @@ Partial Public Class HOF_Creator
 
     Private Sub txt_9xx_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_9xx.TextChanged
         ' Only the numeric part before the first hyphen is stored. This handler runs on every
-        ' keystroke, and CInt throws on text without a numeric prefix.
-        updateGlobalString(3, CInt(txt_9xx.Text.Split("-")(0)))
+        ' keystroke; an empty or non-numeric box stores an empty code.
+        Dim code As String = txt_9xx.Text.Split("-")(0)
+        updateGlobalString(3, If(IsNumeric(code), CStr(CInt(code)), ""))
     End Sub
 
     Private Sub txt_8xx_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_8xx.TextChanged
-        updateGlobalString(4, CInt(txt_8xx.Text.Split("-")(0)))
+        Dim code As String = txt_8xx.Text.Split("-")(0)
+        updateGlobalString(4, If(IsNumeric(code), CStr(CInt(code)), ""))
     End Sub
 
     Private Sub txt_5xx_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_5xx.SelectedIndexChanged
-        updateGlobalString(5, CInt(txt_5xx.Text.Split("-")(0)))
+        Dim code As String = txt_5xx.Text.Split("-")(0)
+        updateGlobalString(5, If(IsNumeric(code), CStr(CInt(code)), ""))
     End Sub
 
     Private Sub FerienmodderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FerienmodderToolStripMenuItem.Click
@@ -354,22 +362,27 @@ Partial Public Class HOF_Creator
             regkey.SetValue("", namedesdateityps)
             regkey.SetValue("Content Type", "text/plain")
             regkey.SetValue("PerceivedType", "text")
+            regkey.Close()
             'Um ShellNew Eintrag zu erstellen
             regkey = My.Computer.Registry.ClassesRoot.CreateSubKey(endung & "\ShellNew")
             ' An empty NullFile value under ShellNew lets Explorer's New menu create an empty file
             ' of this type.
             regkey.SetValue("Nullfile", "")
+            regkey.Close()
             regkey = My.Computer.Registry.ClassesRoot.CreateSubKey(namedesdateityps)
             regkey.SetValue("", namedesdateityps)
+            regkey.Close()
 
             '######## Erstellen der Eigentlichen Routen
             regopen = My.Computer.Registry.ClassesRoot.CreateSubKey(namedesdateityps & "\shell\open\command")
-            ' The program path is quoted and %1 passes the opened file's path.
-            regopen.SetValue("", """" & pfadzuprogramm & """" & " %1")
+            ' The program path and %1, the opened file's path, are both quoted.
+            regopen.SetValue("", """" & pfadzuprogramm & """" & " ""%1""")
+            regopen.Close()
 
             '######## Erstellen des TypeOuts
             regtpyoutl = My.Computer.Registry.ClassesRoot.CreateSubKey(namedesdateityps & "\DefaultIcon")
             regtpyoutl.SetValue("", """" & pfadzuicon & """")
+            regtpyoutl.Close()
         Catch ex As Exception
             Return False
         End Try

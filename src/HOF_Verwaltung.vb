@@ -9,6 +9,7 @@ Public Class HOF_Verwaltung
 
         With fileChooser
             .Filter = "hof-Dateien|*.hof"
+            .Multiselect = True
 
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 For Each file As String In .FileNames

@@ -112,10 +112,11 @@ Public Class MapTools
         Next
 
         bgw_loadmap.ReportProgress(-5, "Lade Parklist")
-        ' Every parklist line becomes an object entry, with the pseudo tile name "parklist_p" in
-        ' place of a tile.
+        ' Every parklist line that is not blank becomes an object entry, with the pseudo tile name
+        ' "parklist_p" in place of a tile.
         Dim parklist() As String = My.Computer.FileSystem.ReadAllText(mappath & "\parklist_p.txt", System.Text.Encoding.GetEncoding(1250)).Split(vbLf)
         For Each obj As String In parklist
+            If obj.Trim() = "" Then Continue For
             Dim added As Boolean = False
             For Each item As KeyValuePair(Of String, String) In cur_objects
                 If item.Key = obj.Trim() And item.Value = "parklist_p" Then added = True : Exit For
@@ -147,17 +148,18 @@ Public Class MapTools
                 End Try
             ElseIf ailist(objectcount).Trim.Contains("[ailist]") Then
                 ' In [ailist], the entry count is on the fourth line and exactly that many entries
-                ' follow it.
+                ' follow it; a count of 0 reads none.
                 Dim anzahl As Integer = CInt(ailist(objectcount + 3))
                 objectcount += 4
-                Do
+                Do While anzahl > 0
                     Try
                         cur_vehicles.Add(ailist(objectcount).Trim.Split(vbTab)(0))
                     Catch
                     End Try
                     objectcount += 1
                     anzahl -= 1
-                Loop Until anzahl = 0
+                Loop
+                objectcount -= 1
             End If
             ' The inner loops stop on the last line they consumed, so this step moves past it.
             objectcount += 1
@@ -216,6 +218,11 @@ Public Class MapTools
     End Sub
 
     Private Sub bgw_loadmap_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgw_loadmap.RunWorkerCompleted
+        ' A failed load shows its error and leaves no map listed, not the one loaded before.
+        If e.Error IsNot Nothing Then
+            objects.Clear() : splines.Clear() : vehicles.Clear() : textures.Clear()
+            MsgBox("Die Karte konnte nicht geladen werden: " & e.Error.Message)
+        End If
         fillListBoxes()
     End Sub
 
@@ -447,6 +454,8 @@ Public Class MapTools
     End Sub
 
     Private Sub cmd_obj_replace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_obj_replace.Click
+        ' One replace runs at a time.
+        If bgw_replace.IsBusy = True Then Exit Sub
         MsgBox("Die Funktion kann zu unvorhersehbaren Ergebnissen führen und wird auf eigene Gefahr benutzt.")
         ' Exactly one object must be selected, since one path is swapped per run.
         If lb_objects.SelectedItems.Count = 1 Then

@@ -29,14 +29,14 @@ Public Class PinChanger
     End Sub
 
     ''' <summary>
-    ''' One handler serves all three boxes. Empty or blank text passes the loop and leaves saving
-    ''' enabled.
+    ''' One handler serves all three boxes and checks them all, so saving stays off while any box
+    ''' holds another character. Empty or blank text passes the loop and leaves saving enabled.
     ''' </summary>
     Private Sub txt_fahrernummer_TextChanged(sender As System.Object, e As System.EventArgs) Handles txt_fahrernummer.TextChanged, txt_pin.TextChanged, txt_dienstnummer.TextChanged
         Dim cur_textbox As TextBox = CType(sender, TextBox)
         Dim thischar As Char
         ' Spaces at either end are not flagged because saving trims every line anyway.
-        Dim newstring As String = cur_textbox.Text.Trim()
+        Dim newstring As String = txt_fahrernummer.Text.Trim() & txt_pin.Text.Trim() & txt_dienstnummer.Text.Trim()
         For Each thischar In newstring
             If allowedchars.Contains(thischar) Then
                 'do nothing. char is ok.
@@ -53,9 +53,10 @@ Public Class PinChanger
         data(2) = Me.txt_fahrernummer.Text
         data(6) = Me.txt_pin.Text
         data(10) = Me.txt_dienstnummer.Text
-        Dim writetext As String = ""
+        Dim writetext As String = Nothing
         For Each thisstring In data
-            If writetext = "" Then
+            ' Only the first line starts the text, so blank lines at the top are kept.
+            If writetext Is Nothing Then
                 ' Trimming here strips that leftover LF and any spaces, so lines are joined by
                 ' exactly one CRLF and the file is overwritten.
                 writetext = thisstring.Trim()

@@ -9,9 +9,9 @@ Public Class Startup
 
         ' Checken ob neue Version
         Try
-            Dim version As String = mywebclient.DownloadString("http://updates.example/Programme/OMSITools/version.txt")
+            Dim version As String = mywebclient.DownloadString("https://updates.example/Programme/OMSITools/version.txt")
             If CInt(version) > CInt(My.Resources.internal_version) Then
-                mywebclient.DownloadFile("http://updates.example/Programme/OMSITools/Update.exe", Application.StartupPath & "\Update.exe")
+                mywebclient.DownloadFile("https://updates.example/Programme/OMSITools/Update.exe", Application.StartupPath & "\Update.exe")
                 Process.Start(Application.StartupPath & "\Update.exe")
                 End
             End If

@@ -57,11 +57,12 @@ Public Class Trip
 
         i = stoppstart + 2
         v_stops = New List(Of String)
-        Do
+        ' A count of 0 reads no stop.
+        Do Until i > stoppend
             ' Stop names are stored trimmed.
             v_stops.Add(hofdata(i).Trim)
             i += 1
-        Loop Until i > stoppend
+        Loop
 
     End Sub
 

@@ -193,6 +193,12 @@ Public Class TripChecker
         lb_trips.Items.Clear()
         lb_missing_tracks.Items.Clear()
         lb_missing_trips.Items.Clear()
+        ' A failed load shows its error with empty lists, not the results of the map before.
+        If e.Error IsNot Nothing Then
+            ProgressBar1.Style = ProgressBarStyle.Blocks
+            MsgBox("Die Karte konnte nicht geladen werden: " & e.Error.Message)
+            Exit Sub
+        End If
 
         For Each otr As String In trackswithoutuse
             lb_tracks.Items.Add(otr)
@@ -223,12 +229,13 @@ Public Class TripChecker
         ' The PinChanger entry is shown only when this vehicle file exists in the OMSI folder.
         If My.Computer.FileSystem.FileExists(My.Settings.omsipath & "\Vehicles\HH109_Stadtgelenkbus2012_HHA\Script\ticketprinter_almex_constfile.txt") Then C2PinChangerToolStripMenuItem1.Visible = True
 
-        Dim webClient As New WebClient
+        Using webClient As New WebClient
 
-        Try
-            Dim pageHTML As String = webClient.DownloadString(My.Resources.Analytics_URL & "tripchecker")
-        Catch
-        End Try
+            Try
+                Dim pageHTML As String = webClient.DownloadString(My.Resources.Analytics_URL & "tripchecker")
+            Catch
+            End Try
+        End Using
     End Sub
 
 

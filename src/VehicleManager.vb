@@ -89,11 +89,10 @@ Public Class VehicleManager
                 bus.description = rtb_beschreibung.Text
 
                 bus.save("")
-                ' create_listbox assigns a new list to vehicles, so this loop keeps going through
-                ' the old list.
-                Call create_listbox()
             End If
         Next
+        ' Rebuilt once all are saved, since the rebuild clears the type selection the loop compares with.
+        Call create_listbox()
     End Sub
 
 

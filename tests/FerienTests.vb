@@ -19,12 +19,24 @@ Public Class FerienTests
         Assert.Equal({"Osterferien", "Sommerferien"}, form.lv_ferien.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
         Assert.Equal("25.3.2024", form.lv_ferien.Items(0).SubItems(1).Text)
         Assert.Equal(2, form.lv_feiertage.Items.Count)
+        form.cmd_ferien_remove.PerformClick()
+        form.lv_ferien.Items(0).Selected = True
+        Omsi.Answer(DialogResult.Yes)
+        form.cmd_ferien_remove.PerformClick()
+        Assert.Equal({"Sommerferien"}, form.lv_ferien.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        form.lv_feiertage.Items(0).Selected = True
+        Omsi.Answer(DialogResult.Yes)
+        form.cmd_feiertag_rem.PerformClick()
+        Assert.Equal(1, form.lv_feiertage.Items.Count)
         form.MariäHimmelfahrtToolStripMenuItem.PerformClick()
         form.SpeichernToolStripMenuItem.PerformClick()
+        form.lb_year.SelectedItem = form.lb_year.Items(1)
         LoadMap(form)
+        Assert.Equal(form.lb_year.Items(1), form.lb_year.SelectedItem)
         form.SpeichernToolStripMenuItem.PerformClick()
         Dim saved As String = Omsi.ReadText(file)
         Assert.Contains("[holiday]" & vbCrLf & "20240815" & vbCrLf & "Mariä Himmelfahrt 2024", saved)
+        Assert.DoesNotContain("20240325", saved)
         LoadMap(form)
         form.SpeichernToolStripMenuItem.PerformClick()
         Assert.Equal(saved, Omsi.ReadText(file))
@@ -67,6 +79,20 @@ Public Class FerienTests
         Assert.Contains("Karfreitag 2024=29.3.2024", days)
         Assert.Contains("Heilige drei Könige 2024=6.1.2024", days)
         Assert.DoesNotContain("Reformationstag 2024=31.10.2024", days)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyMapTakesNewEntriesInTheCurrentYear()
+        File.WriteAllText(Path.Combine(Omsi.Fresh(), "maps", "Musterstadt", "Holidays.txt"), "")
+        Dim form As New Ferienmodder
+        form.Show()
+        LoadMap(form)
+        Assert.Equal(Now.Year, form.lb_year.SelectedItem)
+        form.cmd_ferien_add.PerformClick()
+        form.cmd_feiertag_add.PerformClick()
+        Assert.Equal("NEU", form.lv_ferien.Items(0).Text)
+        Assert.Equal("1.1." & Now.Year, form.lv_feiertage.Items(0).SubItems(1).Text)
         form.Dispose()
     End Sub
 End Class

@@ -68,6 +68,9 @@ Public Class HofTests
         Assert.Equal("01-""E"" an erster Stelle", form.txt_9xx.Text)
         Assert.Equal("04-""N"" an erster Stelle", form.txt_8xx.Text)
         Assert.Equal({"1", "4", "5"}, form.hof.globalstr.Skip(3))
+        form.txt_9xx.Text = ""
+        form.txt_8xx.Text = "x"
+        Assert.Equal({"", "", "5"}, form.hof.globalstr.Skip(3))
         form.cmd_term_add.PerformClick()
         form.CheckBox1.Checked = True
         Assert.True(form.hof.getTerminusByCode(-1).allex)
@@ -78,16 +81,30 @@ Public Class HofTests
         form.txt_stop_innenanzeige_wien.Text = "Markt" & vbLf & "Platz"
         GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.txt_stop_innenanzeige_wien, {EventArgs.Empty})
         Assert.Equal("Markt@Platz", form.hof.getBusstopByInterName("Schule").wien_innenanzeige)
+        form.DatenNeuLadenToolStripMenuItem.PerformClick()
+        Assert.Equal("Schule", form.lv_busstops.SelectedItems(0).Text)
         form.TabControl1.SelectedTab = form.TabPage1
         form.lv_terminii.SelectedItems.Clear()
         form.lv_terminii.Items(2).Selected = True
         Assert.Equal("Rathaus", form.txt_term_name.Text)
         Assert.Equal("rh_steck", form.txt_term_steckschild.Text)
         Assert.True(form.CheckBox1.Checked)
+        form.txt_term_lawo_seite_unten.Text = "rh_lawo"
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.txt_term_lawo_seite_unten, {EventArgs.Empty})
+        Assert.Equal("rh_lawo", form.hof.getTerminusByName("Rathaus").LAWO_Seite_Unten)
+        Assert.Equal("Rathaus", form.txt_term_name.Text)
+        Assert.Equal(form.nud_term_id.Value.ToString, form.lv_terminii.SelectedItems(0).Text)
         form.TabControl1.SelectedTab = form.TabPage3
         form.lb_trips.SelectedIndex = 1
         Assert.Equal({"Rathaus", "Schule", "Markt", "Bahnhof"}, form.lb_stops.Items.Cast(Of String))
         Assert.Equal("3-Bahnhof", form.cmb_trip_terminus.Text)
+        form.cmb_stop.Text = "Markt"
+        form.cmd_stops_add.PerformClick()
+        form.lb_stops.SelectedIndex = 4
+        form.cmb_stop.Text = "Rathaus"
+        form.lb_stops.SelectedIndex = 4
+        form.cmb_stop.Text = "Schule"
+        Assert.Equal({"Rathaus", "Schule", "Markt", "Bahnhof", "Schule"}, form.hof.getTripByLineCirc("1002").stops)
         form.Dispose()
     End Sub
 End Class

@@ -14,6 +14,9 @@ Public Class MapTests
     <Fact>
     Public Sub MapToolsListsTheMapFilesInEachModeAndReplacesAnObject()
         Dim omsipath As String = Omsi.Fresh()
+        Dim mapfolder As String = Path.Combine(omsipath, "maps", "Musterstadt")
+        File.AppendAllText(Path.Combine(mapfolder, "parklist_p.txt"), vbCrLf)
+        File.AppendAllText(Path.Combine(mapfolder, "ailists.cfg"), "[ailist]|Leer|1|0|[aigroup_depot_typgroup_2]|Vehicles\MAN_NL202\MAN_NL202.bus|".Replace("|", vbCrLf))
         Omsi.Settings.ShowMode = 1
         Dim form As New MapTools
         form.Show()
@@ -23,7 +26,7 @@ Public Class MapTests
         Omsi.WaitFor(Function() Not form.bgw_loadmap.IsBusy)
         Assert.Equal({"Sceneryobjects\Houses\haus1.sco", "Sceneryobjects\Lamps\lamp.sco", "Sceneryobjects\Signs\busstop.sco", "Sceneryobjects\Trees\oak.sco", "Vehicles\Cars\Golf\golf.sco"}, Items(form.lb_objects))
         Assert.Equal({"Splines\Rail\gleis.sli", "Splines\Road\str_2spur.sli"}, Items(form.lb_splines))
-        Assert.Equal(5, form.lb_ailist.Items.Count)
+        Assert.Equal(6, form.lb_ailist.Items.Count)
         Assert.Equal("Texturen (3)", form.TabPage4.Text)
         ShowMode(form, 2)
         Assert.Equal({"Sceneryobjects\Houses\haus1.sco", "Sceneryobjects\Lamps\lamp.sco", "Vehicles\Cars\Golf\golf.sco"}, Items(form.lb_objects))
@@ -52,6 +55,11 @@ Public Class MapTests
         Omsi.WaitFor(Function() Not form.bgw_loadmap.IsBusy)
         ShowMode(form, 2)
         Assert.Equal({"Sceneryobjects\Houses\haus1.sco", "Sceneryobjects\Lamps\lamp.sco", "Vehicles\Cars\Golf\golf.sco"}, Items(form.lb_objects))
+        File.Delete(Path.Combine(mapfolder, "Global.cfg"))
+        Omsi.Answer(DialogResult.OK)
+        map.PerformClick()
+        Omsi.WaitFor(Function() Not form.bgw_loadmap.IsBusy)
+        Assert.Empty(form.lb_objects.Items)
         form.Dispose()
     End Sub
 
@@ -74,6 +82,12 @@ Public Class MapTests
         Assert.Equal({"Gleis9"}, form.lb_tracks.Items.Cast(Of String))
         Assert.Equal({"C"}, form.lb_missing_trips.Items.Cast(Of String))
         Assert.Equal({"Gleis2"}, form.lb_missing_tracks.Items.Cast(Of String))
+        write("Plan.ttl", "[addtrip]|A|[addtrip]")
+        Omsi.Answer(DialogResult.OK)
+        map.PerformClick()
+        Omsi.WaitFor(Function() Not form.bgw_loadmap.IsBusy)
+        Assert.Empty(form.lb_trips.Items)
+        Assert.Equal(ProgressBarStyle.Blocks, form.ProgressBar1.Style)
         form.Dispose()
     End Sub
 End Class

@@ -37,6 +37,23 @@ Friend Module Omsi
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Answers the next modal message box with the given result, from a timer on the UI thread.
+    ''' </summary>
+    Public Sub Answer(ByVal result As DialogResult)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.Modal Then
+                                           timer.Stop()
+                                           f.DialogResult = result
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
     Public Function ReadText(ByVal file As String) As String
         Return My.Computer.FileSystem.ReadAllText(file, Text.Encoding.GetEncoding(1250))
     End Function

@@ -23,15 +23,21 @@ Public Class VehicleTests
 
     <Fact>
     Public Sub ReadingTheVehiclesAgainListsEachOnce()
-        Omsi.Fresh()
+        Dim vehicles As String = Path.Combine(Omsi.Fresh(), "Vehicles")
+        File.Copy(Path.Combine(vehicles, "MAN_NL202", "MAN_NL202.bus"), Path.Combine(vehicles, "MAN_NL202", "MAN_NL202_Gelenk.bus"))
         Dim form As New VehicleManager
         form.Show()
         form.DatenNeuEinlesenToolStripMenuItem.PerformClick()
         Assert.Equal({"Ikarus", "MAN"}, form.lb_manufactors.Items.Cast(Of String))
         form.lb_manufactors.SelectedItem = "MAN"
-        Assert.Equal({"NL202", "SD202"}, form.lb_bustypes.Items.Cast(Of String))
+        Assert.Equal({"NL202", "NL202", "SD202"}, form.lb_bustypes.Items.Cast(Of String))
         form.lb_bustypes.SelectedItem = "NL202"
         Assert.Equal("Niederflurbus." & vbCrLf & "Zweite Zeile.", form.rtb_beschreibung.Text.Replace(vbLf, vbCrLf).Replace(vbCr & vbCr, vbCr))
+        form.txt_busses.Text = "NL202 neu"
+        form.cmd_save.PerformClick()
+        For Each file In {"MAN_NL202.bus", "MAN_NL202_Gelenk.bus"}
+            Assert.Equal("NL202 neu", New Vehicle(Path.Combine(vehicles, "MAN_NL202", file)).type)
+        Next
         form.Dispose()
     End Sub
 
@@ -43,6 +49,8 @@ Public Class VehicleTests
         Assert.NotNull(form.BackgroundImage)
         Assert.Equal({"1234", "5678", "42"}, {form.txt_fahrernummer.Text, form.txt_pin.Text, form.txt_dienstnummer.Text})
         form.txt_pin.Text = "12a4"
+        Assert.False(form.cmd_do_it.Enabled)
+        form.txt_dienstnummer.Text = "43"
         Assert.False(form.cmd_do_it.Enabled)
         form.txt_pin.Text = "1299"
         Assert.True(form.cmd_do_it.Enabled)
