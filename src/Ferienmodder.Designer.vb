@@ -30,7 +30,7 @@ Partial Class Ferienmodder
         Me.HofCreatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MapToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TripCheckerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MapToolsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VehicleManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ÜberDasProgrammToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.KarteLadenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -101,7 +101,7 @@ Partial Class Ferienmodder
         '
         'WeitereToolsToolStripMenuItem
         '
-        Me.WeitereToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2PinChangerToolStripMenuItem1, Me.FerienmodderToolStripMenuItem, Me.HofCreatorToolStripMenuItem, Me.MapToolsToolStripMenuItem, Me.TripCheckerToolStripMenuItem, Me.MapToolsToolStripMenuItem1, Me.ToolStripSeparator1, Me.ÜberDasProgrammToolStripMenuItem1})
+        Me.WeitereToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2PinChangerToolStripMenuItem1, Me.FerienmodderToolStripMenuItem, Me.HofCreatorToolStripMenuItem, Me.MapToolsToolStripMenuItem, Me.TripCheckerToolStripMenuItem, Me.VehicleManagerToolStripMenuItem, Me.ToolStripSeparator1, Me.ÜberDasProgrammToolStripMenuItem1})
         Me.WeitereToolsToolStripMenuItem.Name = "WeitereToolsToolStripMenuItem"
         Me.WeitereToolsToolStripMenuItem.Size = New System.Drawing.Size(27, 20)
         Me.WeitereToolsToolStripMenuItem.Text = "≡"
@@ -138,11 +138,11 @@ Partial Class Ferienmodder
         Me.TripCheckerToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.TripCheckerToolStripMenuItem.Text = "TripChecker"
         '
-        'MapToolsToolStripMenuItem1
+        'VehicleManagerToolStripMenuItem
         '
-        Me.MapToolsToolStripMenuItem1.Name = "MapToolsToolStripMenuItem1"
-        Me.MapToolsToolStripMenuItem1.Size = New System.Drawing.Size(180, 22)
-        Me.MapToolsToolStripMenuItem1.Text = "VehicleManager"
+        Me.VehicleManagerToolStripMenuItem.Name = "VehicleManagerToolStripMenuItem"
+        Me.VehicleManagerToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.VehicleManagerToolStripMenuItem.Text = "VehicleManager"
         '
         'ToolStripSeparator1
         '
@@ -561,7 +561,7 @@ Partial Class Ferienmodder
     Friend WithEvents HofCreatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MapToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TripCheckerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MapToolsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VehicleManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ÜberDasProgrammToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KarteLadenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

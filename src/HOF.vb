@@ -27,9 +27,9 @@ Public Class Hof
         Return Nothing
     End Function
 
-    Public Function getBusstopByInterName(ByVal id As String) As Busstop
+    Public Function getBusstopByInterName(ByVal internname As String) As Busstop
         For Each b As Busstop In busstops
-            If b.internname = id Then
+            If b.internname = internname Then
                 Return b
             End If
         Next

@@ -15,7 +15,7 @@ Partial Class HOF_Creator
         Me.HofCreatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MapToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TripCheckerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MapToolsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VehicleManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ÜberDasProgrammToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -214,7 +214,7 @@ Partial Class HOF_Creator
         '
         'WeitereToolsToolStripMenuItem
         '
-        Me.WeitereToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2PinChangerToolStripMenuItem1, Me.FerienmodderToolStripMenuItem, Me.HofCreatorToolStripMenuItem, Me.MapToolsToolStripMenuItem, Me.TripCheckerToolStripMenuItem, Me.MapToolsToolStripMenuItem1, Me.ToolStripSeparator1, Me.ÜberDasProgrammToolStripMenuItem1})
+        Me.WeitereToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.C2PinChangerToolStripMenuItem1, Me.FerienmodderToolStripMenuItem, Me.HofCreatorToolStripMenuItem, Me.MapToolsToolStripMenuItem, Me.TripCheckerToolStripMenuItem, Me.VehicleManagerToolStripMenuItem, Me.ToolStripSeparator1, Me.ÜberDasProgrammToolStripMenuItem1})
         Me.WeitereToolsToolStripMenuItem.Name = "WeitereToolsToolStripMenuItem"
         Me.WeitereToolsToolStripMenuItem.Size = New System.Drawing.Size(27, 23)
         Me.WeitereToolsToolStripMenuItem.Text = "≡"
@@ -251,11 +251,11 @@ Partial Class HOF_Creator
         Me.TripCheckerToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.TripCheckerToolStripMenuItem.Text = "TripChecker"
         '
-        'MapToolsToolStripMenuItem1
+        'VehicleManagerToolStripMenuItem
         '
-        Me.MapToolsToolStripMenuItem1.Name = "MapToolsToolStripMenuItem1"
-        Me.MapToolsToolStripMenuItem1.Size = New System.Drawing.Size(180, 22)
-        Me.MapToolsToolStripMenuItem1.Text = "VehicleManager"
+        Me.VehicleManagerToolStripMenuItem.Name = "VehicleManagerToolStripMenuItem"
+        Me.VehicleManagerToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.VehicleManagerToolStripMenuItem.Text = "VehicleManager"
         '
         'ToolStripSeparator1
         '

@@ -22,14 +22,14 @@ Partial Public Class HOF_Creator
                 Dim Busstops As New List(Of KeyValuePair(Of Integer, String))
                 ' Code page 1250 is the Windows Central European encoding. The .ttp files below
                 ' are read the same way.
-                Dim Bastlines() As String = My.Computer.FileSystem.ReadAllText(folder & "\Busstops.cfg", System.Text.Encoding.GetEncoding(1250)).Split(vbCrLf)
+                Dim busstoplines() As String = My.Computer.FileSystem.ReadAllText(folder & "\Busstops.cfg", System.Text.Encoding.GetEncoding(1250)).Split(vbCrLf)
                 ' The loop ends one line before the last, so i + 1 stays in range. The ID is read
                 ' three lines below the header, and CInt throws if that line is not a number.
-                For i As Integer = 0 To Bastlines.Length - 2
-                    If Bastlines(i).Contains("[busstop]") Then
+                For i As Integer = 0 To busstoplines.Length - 2
+                    If busstoplines(i).Contains("[busstop]") Then
                         ' Each entry pairs the numeric stop ID with the stop name from the line
                         ' after the header. Trim strips leftover line-break characters and spaces.
-                        Busstops.Add(New KeyValuePair(Of Integer, String)(CInt(Bastlines(i + 3).Trim), Bastlines(i + 1).Trim))
+                        Busstops.Add(New KeyValuePair(Of Integer, String)(CInt(busstoplines(i + 3).Trim), busstoplines(i + 1).Trim))
                     End If
                 Next
                 For Each ttp As String In My.Computer.FileSystem.GetFiles(folder, FileIO.SearchOption.SearchTopLevelOnly, "*.ttp")
@@ -322,14 +322,14 @@ Partial Public Class HOF_Creator
         updateGlobalString(2, txt_seitenschildordner.Text)
     End Sub
 
-    Private Sub txt_9xx_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_9xx.TextChanged
+    Private Sub txt_9xx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_9xx.TextChanged
         ' Only the numeric part before the first hyphen is stored. This handler runs on every
         ' keystroke; an empty or non-numeric box stores an empty code.
         Dim code As String = txt_9xx.Text.Split("-")(0)
         updateGlobalString(3, If(IsNumeric(code), CStr(CInt(code)), ""))
     End Sub
 
-    Private Sub txt_8xx_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_8xx.TextChanged
+    Private Sub txt_8xx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_8xx.TextChanged
         Dim code As String = txt_8xx.Text.Split("-")(0)
         updateGlobalString(4, If(IsNumeric(code), CStr(CInt(code)), ""))
     End Sub
@@ -353,7 +353,7 @@ Partial Public Class HOF_Creator
     ''' </summary>
     Private Function Registerfile(ByVal endung As String, ByVal namedesdateityps As String, ByVal pfadzuprogramm As String, ByVal pfadzuicon As String) As Boolean
         Try
-            Dim regtpyoutl As RegistryKey
+            Dim regicon As RegistryKey
             Dim regkey As RegistryKey
             Dim regopen As RegistryKey
 
@@ -380,9 +380,9 @@ Partial Public Class HOF_Creator
             regopen.Close()
 
             '######## Erstellen des TypeOuts
-            regtpyoutl = My.Computer.Registry.ClassesRoot.CreateSubKey(namedesdateityps & "\DefaultIcon")
-            regtpyoutl.SetValue("", """" & pfadzuicon & """")
-            regtpyoutl.Close()
+            regicon = My.Computer.Registry.ClassesRoot.CreateSubKey(namedesdateityps & "\DefaultIcon")
+            regicon.SetValue("", """" & pfadzuicon & """")
+            regicon.Close()
         Catch ex As Exception
             Return False
         End Try

@@ -24,7 +24,7 @@ Partial Public Class HOF_Creator
         Me.Close()
     End Sub
 
-    Private Sub MapToolsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles MapToolsToolStripMenuItem1.Click
+    Private Sub MapToolsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles VehicleManagerToolStripMenuItem.Click
         changepage = True
         VehicleManager.Show()
         Me.Close()
@@ -166,9 +166,9 @@ Partial Public Class HOF_Creator
         Next
         lv_terminii.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
         Try
-            Dim moo As ListViewItem = lv_terminii.Items.Find(prev_sel, False)(0)
-            moo.Selected = True
-            moo.EnsureVisible()
+            Dim item As ListViewItem = lv_terminii.Items.Find(prev_sel, False)(0)
+            item.Selected = True
+            item.EnsureVisible()
         Catch
 
         End Try
@@ -382,10 +382,10 @@ Partial Public Class HOF_Creator
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles TextChanged. It runs on every keystroke but acts only when
-    ''' the text exactly matches an existing stop and a stop of the trip is selected.
+    ''' Runs on every keystroke but acts only when the text exactly matches an existing stop and a
+    ''' stop of the trip is selected.
     ''' </summary>
-    Private Sub cmb_stop_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_stop.TextChanged
+    Private Sub cmb_stop_TextChanged(sender As Object, e As EventArgs) Handles cmb_stop.TextChanged
         If cmb_stop.Items.Contains(cmb_stop.Text) And lb_stops.SelectedIndex <> -1 Then
             ' The selected row is replaced, also when the trip holds the same stop twice.
             lb_stops.Items(lb_stops.SelectedIndex) = cmb_stop.Text

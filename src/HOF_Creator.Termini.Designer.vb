@@ -6,7 +6,7 @@ Partial Class HOF_Creator
     Friend WithEvents C2PinChangerToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MapToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TripCheckerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MapToolsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VehicleManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ÜberDasProgrammToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

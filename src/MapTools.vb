@@ -35,7 +35,7 @@ Public Class MapTools
         ' The C2 entry is shown only when this vehicle file exists in the OMSI folder.
         If My.Computer.FileSystem.FileExists(My.Settings.omsipath & "\Vehicles\HH109_Stadtgelenkbus2012_HHA\Script\ticketprinter_almex_constfile.txt") = True Then Me.C2PinChangerToolStripMenuItem1.Visible = True
         ' Request errors are swallowed so the form still loads offline.
-        Dim newd As WebClient = New WebClient : Try : newd.DownloadString(My.Resources.Analytics_URL & "maptools") : Catch : End Try
+        Dim client As WebClient = New WebClient : Try : client.DownloadString(My.Resources.Analytics_URL & "maptools") : Catch : End Try
     End Sub
 
     ''' <summary>
@@ -128,58 +128,58 @@ Public Class MapTools
         ' ailists.cfg and Global.cfg are split on CR instead, so lines carry a leading LF that
         ' Trim removes.
         Dim ailist() As String = My.Computer.FileSystem.ReadAllText(mappath & "\ailists.cfg", System.Text.Encoding.GetEncoding(1250)).Split(vbCr)
-        Dim objectcount As Integer = 0
+        Dim lineindex As Integer = 0
         Do
-            If ailist(objectcount).Trim.Contains("[aigroup_2]") Then
+            If ailist(lineindex).Trim.Contains("[aigroup_2]") Then
                 ' In [aigroup_2], entries start three lines after the header. Each entry's first
                 ' tab-separated field is read until the [end] line.
-                objectcount += 3
+                lineindex += 3
                 Do
                     Try
-                        cur_vehicles.Add(ailist(objectcount).Trim.Split(vbTab)(0))
+                        cur_vehicles.Add(ailist(lineindex).Trim.Split(vbTab)(0))
                     Catch
                     End Try
-                    objectcount += 1
-                Loop Until ailist(objectcount).Trim.Contains("[end]")
-            ElseIf ailist(objectcount).Trim.Contains("[aigroup_depot_typgroup_2]") Then
+                    lineindex += 1
+                Loop Until ailist(lineindex).Trim.Contains("[end]")
+            ElseIf ailist(lineindex).Trim.Contains("[aigroup_depot_typgroup_2]") Then
                 Try
-                    cur_vehicles.Add(ailist(objectcount + 1).Trim())
+                    cur_vehicles.Add(ailist(lineindex + 1).Trim())
                 Catch
                 End Try
-            ElseIf ailist(objectcount).Trim.Contains("[ailist]") Then
+            ElseIf ailist(lineindex).Trim.Contains("[ailist]") Then
                 ' In [ailist], the entry count is on the fourth line and exactly that many entries
                 ' follow it; a count of 0 reads none.
-                Dim anzahl As Integer = CInt(ailist(objectcount + 3))
-                objectcount += 4
+                Dim anzahl As Integer = CInt(ailist(lineindex + 3))
+                lineindex += 4
                 Do While anzahl > 0
                     Try
-                        cur_vehicles.Add(ailist(objectcount).Trim.Split(vbTab)(0))
+                        cur_vehicles.Add(ailist(lineindex).Trim.Split(vbTab)(0))
                     Catch
                     End Try
-                    objectcount += 1
+                    lineindex += 1
                     anzahl -= 1
                 Loop
-                objectcount -= 1
+                lineindex -= 1
             End If
             ' The inner loops stop on the last line they consumed, so this step moves past it.
-            objectcount += 1
-        Loop Until objectcount >= ailist.Length
+            lineindex += 1
+        Loop Until lineindex >= ailist.Length
         count += 1
         bgw_loadmap.ReportProgress(count, omsi_maps.Count + 2)
 
         bgw_loadmap.ReportProgress(-5, "Lade Texturen")
         Dim globalcfg() As String = My.Computer.FileSystem.ReadAllText(mappath & "\Global.cfg", System.Text.Encoding.GetEncoding(1250)).Split(vbCr)
-        objectcount = 0
+        lineindex = 0
         Do
-            If globalcfg(objectcount).Trim.Contains("[groundtex]") Then
+            If globalcfg(lineindex).Trim.Contains("[groundtex]") Then
                 ' A [groundtex] block names two texture files on the next two lines. Each one is
                 ' added only once.
-                If cur_textures.Contains(globalcfg(objectcount + 1).Trim()) = False Then cur_textures.Add(globalcfg(objectcount + 1).Trim())
-                If cur_textures.Contains(globalcfg(objectcount + 2).Trim()) = False Then cur_textures.Add(globalcfg(objectcount + 2).Trim())
+                If cur_textures.Contains(globalcfg(lineindex + 1).Trim()) = False Then cur_textures.Add(globalcfg(lineindex + 1).Trim())
+                If cur_textures.Contains(globalcfg(lineindex + 2).Trim()) = False Then cur_textures.Add(globalcfg(lineindex + 2).Trim())
             End If
 
-            objectcount += 1
-        Loop Until objectcount >= globalcfg.Length
+            lineindex += 1
+        Loop Until lineindex >= globalcfg.Length
         count += 1
         bgw_loadmap.ReportProgress(count, omsi_maps.Count + 2)
 
@@ -345,7 +345,7 @@ Public Class MapTools
         Me.TabPage4.Text = "Texturen (" & lb_textures.Items.Count & ")"
     End Sub
 
-    Private Sub MapToolsToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MapToolsToolStripMenuItem1.Click
+    Private Sub VehicleManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VehicleManagerToolStripMenuItem.Click
         ' changepage is set first, since Me.Close runs FormClosing right away.
         changepage = True : VehicleManager.Show() : Me.Close()
     End Sub

@@ -9,7 +9,7 @@ Public Class PinChanger
         Me.Close()
     End Sub
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub PinChanger_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         My.Settings.last_open = "pin"
         My.Settings.Save()
         ' Split gets only the first character of vbCrLf, so lines are cut at CR and each keeps a
@@ -68,7 +68,7 @@ Public Class PinChanger
         MsgBox("Erfolgreich übernommen.")
     End Sub
 
-    Private Sub OnMouseDown(Sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub PinChanger_MouseDown(Sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         MouseButton = e.Button
         Me.Update()
         With CurrentPosition
@@ -77,7 +77,7 @@ Public Class PinChanger
         End With
     End Sub
 
-    Private Sub OnMouseMove(Sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub PinChanger_MouseMove(Sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         Select Case MouseButton
             Case Windows.Forms.MouseButtons.Left
                 ' CurrentPosition is the grab point inside the form, so the borderless form
@@ -90,7 +90,7 @@ Public Class PinChanger
         End Select
     End Sub
 
-    Private Sub OnMouseUp(Sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub PinChanger_MouseUp(Sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         MouseButton = MouseButtons.None
     End Sub
 

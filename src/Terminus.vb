@@ -32,13 +32,13 @@ Public Class Terminus
         fillData()
     End Sub
 
-    Sub New(ByVal hof As Hof, ByVal id As String)
+    Sub New(ByVal hof As Hof, ByVal name As String)
         Me.hoffile = hof
         v_data = New List(Of String)
         v_data.Add("")
         v_data.Add("-1")
         ' The value goes into slot 2, which the intern property reads back.
-        v_data.Add(id)
+        v_data.Add(name)
         fillData()
     End Sub
 

@@ -30,7 +30,7 @@ Public Class TripChecker
         Me.Close()
     End Sub
 
-    Private Sub MapToolsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles MapToolsToolStripMenuItem1.Click
+    Private Sub MapToolsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles VehicleManagerToolStripMenuItem.Click
         changepage = True
         VehicleManager.Show()
         Me.Close()
@@ -112,26 +112,26 @@ Public Class TripChecker
         Next
 
         For Each ttp As String In ttps
-            Dim zeilenderttl() As String = My.Computer.FileSystem.ReadAllText(ttp, System.Text.Encoding.GetEncoding(1250)).Split(Chr(13))
+            Dim zeilenderttp() As String = My.Computer.FileSystem.ReadAllText(ttp, System.Text.Encoding.GetEncoding(1250)).Split(Chr(13))
 
             Dim index As Integer = 0
             Do
                 ' Only the first [trip] block of each trip file counts. The line after it names
                 ' the track the trip runs on.
-                If zeilenderttl(index).Trim().Contains("[trip]") Then
-                    Dim kandtrip As String = zeilenderttl(index + 1).Trim
+                If zeilenderttp(index).Trim().Contains("[trip]") Then
+                    Dim kandtrack As String = zeilenderttp(index + 1).Trim
                     Dim vorhan As Boolean = False
-                    For Each gtrips As String In trackswithuse
-                        If gtrips = kandtrip Then
+                    For Each gtracks As String In trackswithuse
+                        If gtracks = kandtrack Then
                             vorhan = True
                             Exit For
                         End If
                     Next
-                    If Not vorhan Then trackswithuse.Add(kandtrip)
+                    If Not vorhan Then trackswithuse.Add(kandtrack)
                     Exit Do
                 End If
                 index = index + 1
-            Loop Until index >= zeilenderttl.Length
+            Loop Until index >= zeilenderttp.Length
         Next
 
         'Das ist das Prinzip (zweiquadrat):

@@ -4,7 +4,7 @@ Public Class VehicleManager
     Dim specialids As New List(Of String)
     Dim changePage As Boolean = False
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub VehicleManager_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         My.Settings.last_open = "vehicle"
         My.Settings.Save()
         Call load_data()
@@ -23,8 +23,8 @@ Public Class VehicleManager
     End Sub
     Public Sub load_data()
         ' Adds to vehicles without clearing it first, so each call adds every .bus file again.
-        For Each dir As String In (My.Computer.FileSystem.GetFiles(My.Settings.omsipath + "\Vehicles\", FileIO.SearchOption.SearchAllSubDirectories, "*.bus"))
-            vehicles.Add(New Vehicle(dir))
+        For Each busfile As String In (My.Computer.FileSystem.GetFiles(My.Settings.omsipath + "\Vehicles\", FileIO.SearchOption.SearchAllSubDirectories, "*.bus"))
+            vehicles.Add(New Vehicle(busfile))
         Next
         Call create_listbox()
     End Sub
