@@ -147,7 +147,7 @@ Public Class Busstop
 
     Public Function CompareTo(ByVal o As Object) As Integer Implements System.IComparable.CompareTo
         If Not TypeOf o Is Busstop Then
-            Throw New ArgumentException("o muss vom Typ 'Busstop' sein, ist aber vom Typ '" & TypeName(o).ToString & "'.")
+            Throw New ArgumentException("o muss vom Typ 'Busstop' sein, ist aber vom Typ '" & TypeName(o) & "'.")
         End If
         Return String.Compare(internname, DirectCast(o, Busstop).internname)
     End Function

@@ -28,7 +28,7 @@ Public Class Feiertag
 
     Public Function CompareTo(ByVal o As Object) As Integer Implements System.IComparable.CompareTo
         If Not TypeOf o Is Feiertag Then
-            Throw New ArgumentException("o muss vom Typ 'Feiertag' sein, ist aber vom Typ '" & TypeName(o).ToString & "'.")
+            Throw New ArgumentException("o muss vom Typ 'Feiertag' sein, ist aber vom Typ '" & TypeName(o) & "'.")
         End If
         Return datum.CompareTo(DirectCast(o, Feiertag).datum)
     End Function

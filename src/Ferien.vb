@@ -23,7 +23,7 @@ Public Class Ferien
 
     Public Function CompareTo(ByVal o As Object) As Integer Implements System.IComparable.CompareTo
         If Not TypeOf o Is Ferien Then
-            Throw New ArgumentException("o muss vom Typ 'Ferien' sein, ist aber vom Typ '" & TypeName(o).ToString & "'.")
+            Throw New ArgumentException("o muss vom Typ 'Ferien' sein, ist aber vom Typ '" & TypeName(o) & "'.")
         End If
         Return begin.CompareTo(DirectCast(o, Ferien).begin)
     End Function

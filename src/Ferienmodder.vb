@@ -64,7 +64,6 @@ Public Class Ferienmodder
         ' test and value below goes through Trim for that reason.
         Dim lines = My.Computer.FileSystem.ReadAllText(path & "\Holidays.txt", System.Text.Encoding.GetEncoding(1250)).Split(vbNewLine)
         Dim i As Integer = 0
-        i = 0
         ' A "[holidays]" block is the header followed by start date, end date and name, the layout
         ' Save writes. A "[holiday]" block is the header, then the date, then the name. The index
         ' moves to the block's last line, which the next pass treats as an ordinary line.
@@ -191,7 +190,6 @@ Public Class Ferienmodder
                 Dim item = lv_ferien.Items.Add(ferie.name)
                 item.SubItems.Add(ferie.begin.Day & "." & ferie.begin.Month & "." & ferie.begin.Year)
                 item.SubItems.Add(ferie.ende.Day & "." & ferie.ende.Month & "." & ferie.ende.Year)
-                item = Nothing
             End If
         Next
 
@@ -199,7 +197,6 @@ Public Class Ferienmodder
             If feiertag.datum.Year = selectedyear Then
                 Dim item = lv_feiertage.Items.Add(feiertag.name)
                 item.SubItems.Add(feiertag.datum.Day & "." & feiertag.datum.Month & "." & feiertag.datum.Year)
-                item = Nothing
             End If
         Next
     End Sub
@@ -478,7 +475,7 @@ Public Class Ferienmodder
         Dim b As Long = Jahr \ 100
         Dim c As Long = (8 * b + 13) \ 25 - 2
         Dim d As Long = b - Jahr \ 400 - 2
-        Dim e As Long = (19 * (Jahr Mod 19) + (15 - c + d) Mod 30) Mod 30
+        Dim e As Long = (19 * a + (15 - c + d) Mod 30) Mod 30
         Dim f As Long
 
         ' Without these two adjustments the formula lands one week too late in the years where e

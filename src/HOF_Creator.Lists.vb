@@ -161,7 +161,6 @@ Partial Public Class HOF_Creator
             For i = 2 To term.data.Count - 1
                 lvi.SubItems.Add(term.data(i))
             Next
-            lvi = Nothing
             cmb_trip_terminus.Items.Add(term.id & "-" & term.intern)
         Next
         lv_terminii.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
@@ -193,7 +192,6 @@ Partial Public Class HOF_Creator
             For i = 1 To stop_.data.Count - 1
                 lvi.SubItems.Add(stop_.data(i))
             Next
-            lvi = Nothing
             cmb_stop.Items.Add(stop_.internname)
         Next
         lv_busstops.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)

@@ -76,7 +76,6 @@ Public Class MapTools
             ' Tiles are split on LF, so each line keeps its trailing CR. That is why every header
             ' and name is trimmed before it is compared.
             objectlist = My.Computer.FileSystem.ReadAllText(map, System.Text.Encoding.GetEncoding(1250)).Split(vbLf)
-            linecount = 0
 
             Do
                 If objectlist(linecount).Trim.Contains("[spline]") Or objectlist(linecount).Trim.Contains("[spline_h]") Then
@@ -416,7 +415,6 @@ Public Class MapTools
             ' Splitting on CR leaves a leading LF on each line. TrimStart in the rebuild below
             ' removes it, and lines are rejoined with CRLF.
             objectlist = My.Computer.FileSystem.ReadAllText(map, System.Text.Encoding.GetEncoding(1250)).Split(vbCr)
-            linecount = 0
             Dim obj_name As String
             Do
                 ' The test needs the closing bracket, so [splineAttachement_repeater] sections do
@@ -465,7 +463,7 @@ Public Class MapTools
                 .Title = "Bitte das neue Objekt auswählen."
                 .Multiselect = False
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                    replacepath = .FileName.ToString
+                    replacepath = .FileName
                     ' The selected item is the full object path, so it compares directly with the
                     ' tile line. The button is off in folder mode, where items are folders.
                     toreplacepath = lb_objects.SelectedItem

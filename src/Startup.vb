@@ -28,7 +28,7 @@ Public Class Startup
             Dim datei As String = My.Application.CommandLineArgs(0)
             Dim newhof As New HOF_Creator
             newhof.Show()
-            newhof.hof = New Hof(My.Computer.FileSystem.ReadAllText(datei, Encoding.GetEncoding(1250)).Split(CChar(vbCrLf)))
+            newhof.hof = New Hof(My.Computer.FileSystem.ReadAllText(datei, Encoding.GetEncoding(1250)).Split(vbCr))
             newhof.refresh_data()
 
             ' Analytics Tracking 
@@ -51,7 +51,7 @@ Public Class Startup
                 End Try
 
                 ' changelog suchen
-                MsgBox("Aktualisierung des Programmes auf Version " & My.Resources.Version & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & Changelog.getChangelog(My.Settings.changelogversion), , "Changelog")
+                MsgBox("Aktualisierung des Programmes auf Version " & My.Resources.Version & vbCrLf & vbCrLf & Changelog.getChangelog(My.Settings.changelogversion), , "Changelog")
                 My.Settings.changelogversion = My.Resources.internal_version
                 My.Settings.Save()
             End If

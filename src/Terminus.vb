@@ -496,7 +496,7 @@ Public Class Terminus
     ''' </summary>
     Public Function CompareTo(ByVal o As Object) As Integer Implements System.IComparable.CompareTo
         If Not TypeOf o Is Terminus Then
-            Throw New ArgumentException("o muss vom Typ 'MeinTyp'sein, ist aber vom Typ '" & TypeName(o).ToString & "'.")
+            Throw New ArgumentException("o muss vom Typ 'MeinTyp'sein, ist aber vom Typ '" & TypeName(o) & "'.")
         End If
 
         ' nehme object und wandel in dein object um

@@ -34,7 +34,7 @@ Public Class Trip
         Me.hoffile = hof
         ' The layout from startindex matches ToString: the header, then the line number, the
         ' description and the destination code.
-        v_linie = hofdata(startindex + 1).ToString.Trim
+        v_linie = hofdata(startindex + 1).Trim
         ' CInt throws if the code line is not numeric.
         v_termi = hoffile.getTerminusByCode(CInt(hofdata(startindex + 3)))
 
@@ -53,7 +53,7 @@ Public Class Trip
             End If
         Loop Until stoppstart <> 0
 
-        Dim stoppend As Integer = CInt(stoppstart + CDbl(hofdata(stoppstart + 1)) + 1)
+        Dim stoppend As Integer = stoppstart + CInt(hofdata(stoppstart + 1)) + 1
 
         i = stoppstart + 2
         v_stops = New List(Of String)
@@ -137,7 +137,7 @@ Public Class Trip
     ''' </summary>
     Public Function CompareTo(ByVal o As Object) As Integer Implements System.IComparable.CompareTo
         If Not TypeOf o Is Trip Then
-            Throw New ArgumentException("o muss vom Typ 'MeinTyp'sein, ist aber vom Typ '" & TypeName(o).ToString & "'.")
+            Throw New ArgumentException("o muss vom Typ 'MeinTyp'sein, ist aber vom Typ '" & TypeName(o) & "'.")
         End If
 
         ' nehme object und wandel in dein object um

@@ -90,7 +90,7 @@ Public Class TripChecker
         For Each ttl As String In ttls
             ' Splitting on CR alone leaves the LF at the start of each line. Trim removes it
             ' before any comparison.
-            Dim zeilenderttl() As String = My.Computer.FileSystem.ReadAllText(ttl, System.Text.Encoding.GetEncoding(1250)).Split(Chr(13))
+            Dim zeilenderttl() As String = My.Computer.FileSystem.ReadAllText(ttl, System.Text.Encoding.GetEncoding(1250)).Split(vbCr)
 
             Dim index As Integer = 0
             Do
@@ -112,7 +112,7 @@ Public Class TripChecker
         Next
 
         For Each ttp As String In ttps
-            Dim zeilenderttp() As String = My.Computer.FileSystem.ReadAllText(ttp, System.Text.Encoding.GetEncoding(1250)).Split(Chr(13))
+            Dim zeilenderttp() As String = My.Computer.FileSystem.ReadAllText(ttp, System.Text.Encoding.GetEncoding(1250)).Split(vbCr)
 
             Dim index As Integer = 0
             Do
@@ -232,7 +232,7 @@ Public Class TripChecker
         Using webClient As New WebClient
 
             Try
-                Dim pageHTML As String = webClient.DownloadString(My.Resources.Analytics_URL & "tripchecker")
+                webClient.DownloadString(My.Resources.Analytics_URL & "tripchecker")
             Catch
             End Try
         End Using
