@@ -167,7 +167,7 @@ Public Class Ferienmodder
         AboutBox1.Show()
     End Sub
 
-    Private Sub MapToolsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles VehicleManagerToolStripMenuItem.Click
+    Private Sub VehicleManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VehicleManagerToolStripMenuItem.Click
         changepage = True
         VehicleManager.Show()
         Me.Close()

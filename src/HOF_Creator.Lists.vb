@@ -24,7 +24,7 @@ Partial Public Class HOF_Creator
         Me.Close()
     End Sub
 
-    Private Sub MapToolsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles VehicleManagerToolStripMenuItem.Click
+    Private Sub VehicleManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VehicleManagerToolStripMenuItem.Click
         changepage = True
         VehicleManager.Show()
         Me.Close()

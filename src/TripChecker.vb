@@ -30,7 +30,7 @@ Public Class TripChecker
         Me.Close()
     End Sub
 
-    Private Sub MapToolsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles VehicleManagerToolStripMenuItem.Click
+    Private Sub VehicleManagerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VehicleManagerToolStripMenuItem.Click
         changepage = True
         VehicleManager.Show()
         Me.Close()
